@@ -1,0 +1,78 @@
+Namespace IniInterop
+Module IniFileNative
+
+    ''' <summary>
+    ''' Ansi marshalling passes text through the system code page, so characters outside it can be
+    ''' lost.
+    ''' </summary>
+    Private Declare Ansi Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, _
+                        ByVal lpKeyName As String, ByVal lpDefault As String, ByVal _
+                        lpReturnedString As String, ByVal nSize As Integer, ByVal _
+                        lpFileName As String) As Integer
+
+    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, _
+                        ByVal lpKeyName As String, ByVal lpString As String, ByVal _
+                        lpFileName As String) As Integer
+
+
+    ''' <summary>
+    ''' Key comes before section here, the reverse of the API order.
+    ''' </summary>
+    Public Function GetIniString(ByVal keyName As Object, ByVal sectionName As Object, ByVal defaultText As Object, ByVal fileName As Object) As String
+
+
+        Dim defaultValue As String
+        '读取指定文件中的相应参数
+
+        defaultValue = defaultText
+
+        Dim buffer As String
+        Dim section As String
+        section = sectionName
+        Dim key As String
+        key = keyName
+        Dim iniPath As String
+        iniPath = fileName
+
+        ' The API keeps one of the 255 slots for a terminating NUL, so longer values are cut to
+        ' 254 characters.
+        buffer = Space(255)
+
+        GetPrivateProfileString(section, key, defaultValue, buffer, Len(buffer), iniPath)
+        GetIniString = Replace(buffer, Chr(0), "")
+
+        Return GetIniString
+
+    End Function
+
+
+    ''' <summary>
+    ''' Returns the API result; zero means the write failed.
+    ''' </summary>
+    Public Function ParseIniLong(ByVal keyName As Object, ByVal sectionName As Object, ByVal fileName As Object, ByVal value As Object) As Long
+
+
+        '写入参数到指定文件中
+        Dim iniPath As String = fileName
+
+        Dim section As String
+        section = sectionName
+        Dim key As String
+        key = keyName
+        Dim text As String
+        text = value
+
+        ParseIniLong = WritePrivateProfileString(section, key, text, iniPath)
+
+        Return ParseIniLong
+
+    End Function
+End Module
+End Namespace
+Namespace SharedData
+Module SharedState
+    Public LastSaveTime As DateTime
+    Public ResultCount As Integer
+    Public ErrorCount As Integer
+End Module
+End Namespace
