@@ -43,7 +43,7 @@ Public Class Form1
 #Region "数据刷新"
 
 #Region "菜单工具栏"
-    Private Sub ToolStripMenuItem1_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 关于AToolStripMenuItem.Click
         About.Show()
     End Sub
 

@@ -1,0 +1,5 @@
+Namespace 激光雷达测速系统
+Public Class About
+
+End Class
+End Namespace
