@@ -39,7 +39,7 @@ Module IniFileNative
         buffer = Space(255)
 
         GetPrivateProfileString(section, key, defaultValue, buffer, Len(buffer), iniPath)
-        GetIniString = Replace(buffer, Chr(0), "")
+        GetIniString = Split(buffer, Chr(0))(0)
 
         Return GetIniString
 
@@ -66,6 +66,17 @@ Module IniFileNative
 
         Return ParseIniLong
 
+    End Function
+
+
+    Private ReadOnly IniPath As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location), "App.ini")
+
+    Public Function ReadIni(ByVal sectionName As String, ByVal keyName As String) As String
+        Return GetIniString(keyName, sectionName, "", IniPath)
+    End Function
+
+    Public Function WriteIni(ByVal sectionName As String, ByVal keyName As String, ByVal value As String) As Long
+        Return ParseIniLong(keyName, sectionName, IniPath, value)
     End Function
 End Module
 End Namespace

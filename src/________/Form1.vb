@@ -47,6 +47,10 @@ Public Class Form1
         About.Show()
     End Sub
 
+    Private Sub 工具TToolStripMenuItem_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 工具TToolStripMenuItem.Click
+        frm_set.Show()
+    End Sub
+
     Private Sub 退出XToolStripMenuItem_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 退出XToolStripMenuItem.Click
         Me.Close()
     End Sub
