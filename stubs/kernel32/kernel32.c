@@ -86,8 +86,10 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *d
     size_t n;
     hit h;
     find(buf, len, section, key, &h);
-    if (h.key_start >= 0) v = h.val;
-    n = h.key_start >= 0 ? h.vlen : strlen(v);
+    if (h.key_start >= 0) {
+        v = h.val;
+        n = h.vlen;
+    } else n = strlen(v);
     if (size <= 0) n = 0;
     else {
         if (n > (size_t)size - 1) n = (size_t)size - 1;
