@@ -73,7 +73,7 @@ Public Class ProgramTests
                        settings.Close()
                    End Sub)
         Dim lines = File.ReadAllLines(IniFile)
-        Assert.Equal({"[SetUp]", "Port=COM3", "Baudrate=9600"}, lines)
+        Assert.Equal({"[SetUp]", "Port=COM3", "Baudrate=9600", "DataBits=", "StopBits=", "Parity="}, lines)
     End Sub
 
     <Fact>

@@ -11,6 +11,9 @@ Public Class frm_set
         '保存当前设置
         WriteIni("SetUp", "Port", C_comb.Text)
         WriteIni("SetUp", "Baudrate", C_BTL.Text)
+        WriteIni("SetUp", "DataBits", C_SJW.Text)
+        WriteIni("SetUp", "StopBits", C_TZW.Text)
+        WriteIni("SetUp", "Parity", C_XYW.Text)
     End Sub
 
 
@@ -23,6 +26,9 @@ Public Class frm_set
 
         C_comb.Text = ReadIni("SetUp", "Port")
         C_BTL.Text = ReadIni("SetUp", "Baudrate")
+        C_SJW.Text = ReadIni("SetUp", "DataBits")
+        C_TZW.Text = ReadIni("SetUp", "StopBits")
+        C_XYW.Text = ReadIni("SetUp", "Parity")
 
     End Sub
 End Class
