@@ -35,23 +35,23 @@ Public Class Form1
     Dim run_flag As Boolean
 
 #Region "窗体加载"
-    Private Sub Form1_Load(ByVal e As Object, ByVal o As EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Vel_e starts as "1". The other string fields stay Nothing until set.
-        Vel_e = CStr("1")
+        Vel_e = "1"
     End Sub
 #End Region
 #Region "数据刷新"
 
 #Region "菜单工具栏"
-    Private Sub ToolStripMenuItem1_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 关于AToolStripMenuItem.Click
+    Private Sub 关于AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于AToolStripMenuItem.Click
         About.Show()
     End Sub
 
-    Private Sub 工具TToolStripMenuItem_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 工具TToolStripMenuItem.Click
+    Private Sub 工具TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具TToolStripMenuItem.Click
         frm_set.Show()
     End Sub
 
-    Private Sub 退出XToolStripMenuItem_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles 退出XToolStripMenuItem.Click
+    Private Sub 退出XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出XToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -71,17 +71,17 @@ Public Class Form1
 
 
 #Region "状态窗"
-    Private Sub StatusStrip1_ItemClicked(ByVal e As System.Object, ByVal o As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles StatusStrip1.ItemClicked
+    Private Sub StatusStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles StatusStrip1.ItemClicked
 
     End Sub
 
 #End Region
 
-    Private Sub Option1_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub Option2_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
@@ -103,42 +103,42 @@ Public Class Form1
     ''' DataReceived is raised on a worker thread, not the UI thread, so any control update here
     ''' must go through Invoke. With no Handles clause, it runs only if attached with AddHandler.
     ''' </summary>
-    Private Sub SerialPort1_DataReceived(ByVal e As System.Object, ByVal o As System.IO.Ports.SerialDataReceivedEventArgs)
+    Private Sub SerialPort1_DataReceived(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs)
 
     End Sub
 
 
 #End Region
 #Region "FMS数据订制"
-    Private Sub FmsOption1_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub FmsOption1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub FmsOption2_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub FmsOption2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub FmsOption3_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub FmsOption3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub FmsOption4_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub FmsOption4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 #End Region
 
-    Private Sub Option3_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub Option4_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub Option5_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub Option6_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub Option6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
