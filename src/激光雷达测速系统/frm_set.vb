@@ -7,7 +7,7 @@ Public Class frm_set
     End Sub
 
 
-    Private Sub btn_save_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Save.Click
+    Private Sub btn_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Save.Click
         '保存当前设置
         WriteIni("SetUp", "Port", C_comb.Text)
         WriteIni("SetUp", "Baudrate", C_BTL.Text)
@@ -18,10 +18,10 @@ Public Class frm_set
 
 
     ''' <summary>
-    ''' Uses the same SetUp section and key names as btn_save_click; renaming either side stops the
+    ''' Uses the same SetUp section and key names as btn_Save_Click; renaming either side stops the
     ''' saved choice from coming back.
     ''' </summary>
-    Private Sub Frm_Setting_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_set_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         '读取前一次通信设置，作为默认显示
 
         C_comb.Text = ReadIni("SetUp", "Port")
