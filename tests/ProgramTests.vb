@@ -79,15 +79,15 @@ Public Class ProgramTests
     <Fact>
     Public Sub GetIniStringGivesDefaultForMissingKeyAndCutsLongValues()
         Dim file = Path.GetTempFileName()
-        Assert.NotEqual(0L, ParseIniLong("Long", "Data", file, New String("x"c, 300)))
+        Assert.NotEqual(0L, WriteIniString("Long", "Data", file, New String("x"c, 300)))
         Assert.Equal("none", GetIniString("Missing", "Data", "none", file))
         Assert.Equal(New String("x"c, 254), GetIniString("Long", "Data", "", file))
         IO.File.Delete(file)
     End Sub
 
     <Fact>
-    Public Sub ParseIniLongReturnsZeroWhenFileCannotBeWritten()
+    Public Sub WriteIniStringReturnsZeroWhenFileCannotBeWritten()
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString(), "App.ini")
-        Assert.Equal(0L, ParseIniLong("Port", "SetUp", file, "COM3"))
+        Assert.Equal(0L, WriteIniString("Port", "SetUp", file, "COM3"))
     End Sub
 End Class

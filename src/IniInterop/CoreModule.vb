@@ -21,27 +21,16 @@ Module IniFileNative
     Public Function GetIniString(ByVal keyName As Object, ByVal sectionName As Object, ByVal defaultText As Object, ByVal fileName As Object) As String
 
 
-        Dim defaultValue As String
         '读取指定文件中的相应参数
 
-        defaultValue = defaultText
-
         Dim buffer As String
-        Dim section As String
-        section = sectionName
-        Dim key As String
-        key = keyName
-        Dim iniPath As String
-        iniPath = fileName
 
         ' The API keeps one of the 255 slots for a terminating NUL, so longer values are cut to
         ' 254 characters.
         buffer = Space(255)
 
-        GetPrivateProfileString(section, key, defaultValue, buffer, Len(buffer), iniPath)
-        GetIniString = Split(buffer, Chr(0))(0)
-
-        Return GetIniString
+        GetPrivateProfileString(sectionName, keyName, defaultText, buffer, Len(buffer), fileName)
+        Return Split(buffer, Chr(0))(0)
 
     End Function
 
@@ -49,22 +38,11 @@ Module IniFileNative
     ''' <summary>
     ''' Returns the API result; zero means the write failed.
     ''' </summary>
-    Public Function ParseIniLong(ByVal keyName As Object, ByVal sectionName As Object, ByVal fileName As Object, ByVal value As Object) As Long
+    Public Function WriteIniString(ByVal keyName As Object, ByVal sectionName As Object, ByVal fileName As Object, ByVal value As Object) As Long
 
 
         '写入参数到指定文件中
-        Dim iniPath As String = fileName
-
-        Dim section As String
-        section = sectionName
-        Dim key As String
-        key = keyName
-        Dim text As String
-        text = value
-
-        ParseIniLong = WritePrivateProfileString(section, key, text, iniPath)
-
-        Return ParseIniLong
+        Return WritePrivateProfileString(sectionName, keyName, value, fileName)
 
     End Function
 
@@ -76,7 +54,7 @@ Module IniFileNative
     End Function
 
     Public Function WriteIni(ByVal sectionName As String, ByVal keyName As String, ByVal value As String) As Long
-        Return ParseIniLong(keyName, sectionName, IniPath, value)
+        Return WriteIniString(keyName, sectionName, IniPath, value)
     End Function
 End Module
 End Namespace
